@@ -62,8 +62,8 @@ Public Class Form1
             ' Keeps only the read-only bit of the attribute mask, which is 1. For example, an attr
             ' of 33 (archive 32 plus read-only 1) gives 1 and shows YES, while 32 gives 0 and
             ' shows NO.
-            rdOnly = attr And 1
-            If rdOnly = 1 Then
+            rdOnly = attr And FileAttribute.ReadOnly
+            If rdOnly = FileAttribute.ReadOnly Then
                 ro1.Text = "YES"
             Else
                 ro1.Text = "NO"
@@ -74,8 +74,8 @@ Public Class Form1
 
         Try
             attr = GetAttr(path2)
-            rdOnly = attr And 1
-            If rdOnly = 1 Then
+            rdOnly = attr And FileAttribute.ReadOnly
+            If rdOnly = FileAttribute.ReadOnly Then
                 ro2.Text = "YES"
             Else
                 ro2.Text = "NO"
@@ -86,8 +86,8 @@ Public Class Form1
 
         Try
             attr = GetAttr(path3)
-            rdOnly = attr And 1
-            If rdOnly = 1 Then
+            rdOnly = attr And FileAttribute.ReadOnly
+            If rdOnly = FileAttribute.ReadOnly Then
                 ro3.Text = "YES"
             Else
                 ro3.Text = "NO"
@@ -98,8 +98,8 @@ Public Class Form1
 
         Try
             attr = GetAttr(path4)
-            rdOnly = attr And 1
-            If rdOnly = 1 Then
+            rdOnly = attr And FileAttribute.ReadOnly
+            If rdOnly = FileAttribute.ReadOnly Then
                 ro4.Text = "YES"
             Else
                 ro4.Text = "NO"
@@ -110,8 +110,8 @@ Public Class Form1
 
         Try
             attr = GetAttr(path5)
-            rdOnly = attr And 1
-            If rdOnly = 1 Then
+            rdOnly = attr And FileAttribute.ReadOnly
+            If rdOnly = FileAttribute.ReadOnly Then
                 ro5.Text = "YES"
             Else
                 ro5.Text = "NO"
@@ -122,8 +122,8 @@ Public Class Form1
 
         Try
             attr = GetAttr(path6)
-            rdOnly = attr And 1
-            If rdOnly = 1 Then
+            rdOnly = attr And FileAttribute.ReadOnly
+            If rdOnly = FileAttribute.ReadOnly Then
                 ro6.Text = "YES"
             Else
                 ro6.Text = "NO"
