@@ -1,8 +1,7 @@
 Public Class Form1
     ''' <summary>
-    ''' These fields are overwritten by every attribute block before they are read.
+    ''' This field is overwritten by every attribute block before it is read.
     ''' </summary>
-    Dim rdOnly As Integer
     Dim attr As Integer
     Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Actualload()
@@ -62,8 +61,7 @@ Public Class Form1
             ' Keeps only the read-only bit of the attribute mask, which is 1. For example, an attr
             ' of 33 (archive 32 plus read-only 1) gives 1 and shows YES, while 32 gives 0 and
             ' shows NO.
-            rdOnly = attr And FileAttribute.ReadOnly
-            If rdOnly = FileAttribute.ReadOnly Then
+            If (attr And FileAttribute.ReadOnly) = FileAttribute.ReadOnly Then
                 ro1.Text = "YES"
             Else
                 ro1.Text = "NO"
@@ -74,8 +72,7 @@ Public Class Form1
 
         Try
             attr = GetAttr(path2)
-            rdOnly = attr And FileAttribute.ReadOnly
-            If rdOnly = FileAttribute.ReadOnly Then
+            If (attr And FileAttribute.ReadOnly) = FileAttribute.ReadOnly Then
                 ro2.Text = "YES"
             Else
                 ro2.Text = "NO"
@@ -86,8 +83,7 @@ Public Class Form1
 
         Try
             attr = GetAttr(path3)
-            rdOnly = attr And FileAttribute.ReadOnly
-            If rdOnly = FileAttribute.ReadOnly Then
+            If (attr And FileAttribute.ReadOnly) = FileAttribute.ReadOnly Then
                 ro3.Text = "YES"
             Else
                 ro3.Text = "NO"
@@ -98,8 +94,7 @@ Public Class Form1
 
         Try
             attr = GetAttr(path4)
-            rdOnly = attr And FileAttribute.ReadOnly
-            If rdOnly = FileAttribute.ReadOnly Then
+            If (attr And FileAttribute.ReadOnly) = FileAttribute.ReadOnly Then
                 ro4.Text = "YES"
             Else
                 ro4.Text = "NO"
@@ -110,8 +105,7 @@ Public Class Form1
 
         Try
             attr = GetAttr(path5)
-            rdOnly = attr And FileAttribute.ReadOnly
-            If rdOnly = FileAttribute.ReadOnly Then
+            If (attr And FileAttribute.ReadOnly) = FileAttribute.ReadOnly Then
                 ro5.Text = "YES"
             Else
                 ro5.Text = "NO"
@@ -122,8 +116,7 @@ Public Class Form1
 
         Try
             attr = GetAttr(path6)
-            rdOnly = attr And FileAttribute.ReadOnly
-            If rdOnly = FileAttribute.ReadOnly Then
+            If (attr And FileAttribute.ReadOnly) = FileAttribute.ReadOnly Then
                 ro6.Text = "YES"
             Else
                 ro6.Text = "NO"
